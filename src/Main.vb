@@ -141,7 +141,7 @@ Public Class Main
     Private Sub DefaultpWord_Click(sender As Object, e As EventArgs) Handles DefaultpWord.Click
         If My.Settings.password = String.Empty Then
             ' With no stored password, the dialog is opened instead so one can be set.
-            frmdPword.Show()
+            Password.Show()
 
         Else
             pword.Text = My.Settings.password
@@ -169,7 +169,7 @@ Public Class Main
     End Sub
 
     Private Sub DefaultPasswordToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DefaultPasswordToolStripMenuItem.Click
-        frmdPword.Show()
+        Password.Show()
     End Sub
 
     Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click

@@ -69,7 +69,7 @@ Partial Class Settings
         Me.RadioButton1.Size = New System.Drawing.Size(295, 19)
         Me.RadioButton1.TabIndex = 1
         Me.RadioButton1.TabStop = True
-        Me.RadioButton1.Text = "I would prefer not to load my saved password."
+        Me.RadioButton1.Text = "I would prefer to load my saved password."
         Me.RadioButton1.UseVisualStyleBackColor = True
         '
         'GroupBox2

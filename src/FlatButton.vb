@@ -1,0 +1,3 @@
+Public Class FlatButton
+    Inherits Button
+End Class

@@ -1,0 +1,3 @@
+Public Class MyRenderer
+    Inherits ToolStripProfessionalRenderer
+End Class

@@ -1,0 +1,3 @@
+Public Class SkyButton
+    Inherits Button
+End Class
