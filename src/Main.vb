@@ -8,24 +8,25 @@ Public Class Main
         MenuStrip1.Renderer = New MyRenderer()
         ' The stored password is filled in only when loadpword is on and a password is stored.
         If My.Settings.loadpword = True And My.Settings.password <> String.Empty Then
-            pword.Text = My.Settings.password
+            pword.Text = Password.Stored()
         Else
             pword.Text = String.Empty
         End If
+        pword_TextChanged(pword, EventArgs.Empty)
     End Sub
 
 
     ''' <summary>
-    ''' The handler takes plain EventArgs and cannot cancel, so the form closes whatever the answer
-    ''' or the save outcome.
+    ''' Closing is cancelled when the changes were to be saved and are still unsaved.
     ''' </summary>
-    Private Sub Main_FormClosing(sender As Object, e As EventArgs) Handles MyBase.FormClosing
+    Private Sub Main_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         If changesMade = True Then
             Select Case MessageBox.Show("Save changes?", "Save changes", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 Case DialogResult.Yes
                     ' Goes through Save file, which opens the Save As dialog when no file is
                     ' loaded yet.
                     Me.SaveFileToolStripMenuItem.PerformClick()
+                    e.Cancel = changesMade
                 Case DialogResult.No
                 Case Else
 
@@ -68,9 +69,9 @@ Public Class Main
             yup = enc.Decrypt(text)
             tbox.Text = yup
         Catch ex As Exception
-            ' Same 7-character match as in EncryptBTN_Click; only "decrypt" is reported as a wrong
-            ' password or a different algorithm.
-            Dim subber As String = Convert.ToString(ex).Substring(Convert.ToString(ex).IndexOf("Type") + 2, 7)
+            ' A CryptographicException on text that is not empty, as a wrong password gives, is
+            ' reported as a wrong password or a different algorithm; anything else as no data.
+            Dim subber As String = If(TypeOf ex Is CryptographicException And tbox.Text <> String.Empty, "decrypt", ex.Message)
             subber = subber.ToLower
             Select Case subber
                 Case "decrypt"
@@ -99,6 +100,7 @@ Public Class Main
                 saveFileName = saveFilePath.Substring(saveFilePath.LastIndexOf("\") + 1)
                 Me.Text = saveFileName & " - CryptoNet"
             End If
+            openFile.Dispose()
         Catch ex As Exception
             MsgBox("Could not find or open file.", MsgBoxStyle.Critical, "Error")
         End Try
@@ -133,6 +135,7 @@ Public Class Main
                 saveFileName = saveFilePath.Substring(saveFilePath.LastIndexOf("\") + 1)
                 Me.Text = saveFileName & " - CryptoNet"
             End If
+            saveFile.Dispose()
         Catch ex As Exception
             MsgBox("Could not save the file.", MsgBoxStyle.Critical, "Error")
         End Try
@@ -144,7 +147,7 @@ Public Class Main
             Password.Show()
 
         Else
-            pword.Text = My.Settings.password
+            pword.Text = Password.Stored()
         End If
     End Sub
 

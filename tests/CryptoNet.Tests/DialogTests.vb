@@ -16,7 +16,7 @@ Public Class DialogTests
         dialog.TextBox2.Text = "new secret"
         Assert.True(dialog.SkyButton1.Enabled)
         dialog.SkyButton1.PerformClick()
-        Assert.Equal("new secret", My.Settings.password)
+        Assert.DoesNotContain("new secret", My.Settings.password)
         Assert.True(dialog.IsDisposed)
         onClick.Invoke(form.DefaultpWord, {EventArgs.Empty})
         Assert.Equal("new secret", form.pword.Text)

@@ -9,9 +9,36 @@ Public Class MainTests
         Return form
     End Function
 
+    ''' <summary>
+    ''' Runs action while a timer answers the dialogs that it opens: a message box is answered
+    ''' with Yes and its text kept, any other dialog is cancelled.
+    ''' </summary>
+    Friend Shared Function AnswerDialogs(action As Action) As List(Of String)
+        Dim messages As New List(Of String)
+        Using timer As New Timer() With {.Interval = 100}
+            AddHandler timer.Tick,
+                Sub()
+                    For Each dialog As Form In Application.OpenForms
+                        If Not dialog.Modal Then Continue For
+                        Dim text As Reflection.FieldInfo = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                        If text IsNot Nothing Then messages.Add(text.GetValue(dialog))
+                        dialog.DialogResult = If(text IsNot Nothing, DialogResult.Yes, DialogResult.Cancel)
+                        Exit For
+                    Next
+                End Sub
+            timer.Start()
+            action()
+        End Using
+        Return messages
+    End Function
+
     <Fact>
     Public Sub StartFillsStoredPasswordOnlyWhenLoadpwordIsOn()
-        My.Settings.password = "stored secret"
+        Dim dialog As New Password()
+        dialog.Show()
+        dialog.TextBox1.Text = "stored secret"
+        dialog.TextBox2.Text = "stored secret"
+        dialog.SkyButton1.PerformClick()
         My.Settings.loadpword = True
         Assert.Equal("stored secret", OpenMain().pword.Text)
         My.Settings.loadpword = False
@@ -19,7 +46,7 @@ Public Class MainTests
     End Sub
 
     <Fact>
-    Public Sub EncryptThenDecryptGivesTheTextBack()
+    Public Sub EncryptThenDecryptGivesTheTextBackOnlyWithThePassword()
         Dim form As Main = OpenMain()
         Dim original As String = "Première ligne" & vbCrLf & "second line: ключ €"
         form.tbox.Text = original
@@ -28,6 +55,21 @@ Public Class MainTests
         Assert.NotEqual(original, form.tbox.Text)
         form.DecryptBTN.PerformClick()
         Assert.Equal(original, form.tbox.Text)
+        form.EncryptBTN.PerformClick()
+        Dim cipher As String = form.tbox.Text
+        form.pword.Text = "wrong"
+        Dim messages As List(Of String) = AnswerDialogs(Sub() form.DecryptBTN.PerformClick())
+        Assert.StartsWith("The password is incorrect", Assert.Single(messages))
+        Assert.Equal(cipher, form.tbox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ClosingAsksToSaveAndStaysOpenWhenTheSaveIsCancelled()
+        Dim form As Main = OpenMain()
+        form.tbox.Text = "unsaved"
+        Assert.Equal({"Save changes?"}, AnswerDialogs(Sub() form.Close()))
+        Assert.False(form.IsDisposed)
+        Assert.Equal("unsaved", form.tbox.Text)
     End Sub
 
     <Fact>
