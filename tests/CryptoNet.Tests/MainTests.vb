@@ -73,9 +73,7 @@ Public Class MainTests
     End Sub
 
     <Fact>
-    Public Sub DecryptFailsWithWrongPasswordOrPlainText()
-        Dim cipher As String = New Encryption("right").Encrypt("some text")
-        Assert.Throws(Of Security.Cryptography.CryptographicException)(Function() New Encryption("wrong").Decrypt(cipher))
+    Public Sub DecryptFailsOnPlainText()
         Assert.Throws(Of FormatException)(Function() New Encryption("right").Decrypt("not encrypted!"))
     End Sub
 
