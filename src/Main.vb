@@ -4,7 +4,7 @@ Public Class Main
     Dim changesMade As Boolean = False
     Dim loadedFile As Boolean = False
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         MenuStrip1.Renderer = New MyRenderer()
         ' The stored password is filled in only when loadpword is on and a password is stored.
         If My.Settings.loadpword = True And My.Settings.password <> String.Empty Then

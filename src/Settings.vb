@@ -11,7 +11,7 @@ Public Class Settings
         NumericUpDown1.Value = My.Settings.pwordlength
     End Sub
 
-    Private Sub SkyButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SkyButton1.Click
+    Private Sub SkyButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SkyButton1.Click
         If RadioButton1.Checked = True Then
             My.Settings.loadpword = True
         Else
@@ -24,7 +24,7 @@ Public Class Settings
         Me.Close()
     End Sub
 
-    Private Sub SkyButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SkyButton2.Click
+    Private Sub SkyButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SkyButton2.Click
         Me.Close()
     End Sub
 End Class
