@@ -36,17 +36,12 @@ Public Class Main
 
     Private Sub EncryptBTN_Click(sender As Object, e As EventArgs) Handles EncryptBTN.Click
         Try
-            Dim pass As String = pword.Text
-            Dim enc As Encryption = New Encryption(pass)
-            Dim text As String
-            text = tbox.Text
-            Dim yup As String
-            yup = enc.Encrypt(text)
-            tbox.Text = yup
+            Dim enc As Encryption = New Encryption(pword.Text)
+            tbox.Text = enc.Encrypt(tbox.Text)
         Catch ex As Exception
             ' Takes the 7 characters starting two past the first "Type" in the exception text and
             ' compares them, lowercased, with "decrypt"; any other text shows the no-data message.
-            Dim subber As String = Convert.ToString(ex).Substring(Convert.ToString(ex).IndexOf("Type") + 2, 7)
+            Dim subber As String = ex.ToString().Substring(ex.ToString().IndexOf("Type") + 2, 7)
             subber = subber.ToLower
             Select Case subber
                 Case "decrypt"
@@ -61,13 +56,8 @@ Public Class Main
 
     Private Sub DecryptBTN_Click(sender As Object, e As EventArgs) Handles DecryptBTN.Click
         Try
-            Dim pass As String = pword.Text
-            Dim enc As Encryption = New Encryption(pass)
-            Dim text As String
-            text = tbox.Text
-            Dim yup As String
-            yup = enc.Decrypt(text)
-            tbox.Text = yup
+            Dim enc As Encryption = New Encryption(pword.Text)
+            tbox.Text = enc.Decrypt(tbox.Text)
         Catch ex As Exception
             ' A CryptographicException on text that is not empty, as a wrong password gives, is
             ' reported as a wrong password or a different algorithm; anything else as no data.

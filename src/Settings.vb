@@ -1,11 +1,10 @@
 Public Class Settings
 
     Private Sub Settings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim boolb As Boolean = True
         Select Case My.Settings.loadpword
             Case False
                 RadioButton1.Checked = False
-            Case boolb
+            Case True
                 RadioButton1.Checked = True
         End Select
         NumericUpDown1.Value = My.Settings.pwordlength
