@@ -41,9 +41,9 @@ Public Class Main
         Catch ex As Exception
             ' Takes the 7 characters starting two past the first "Type" in the exception text and
             ' compares them, lowercased, with "decrypt"; any other text shows the no-data message.
-            Dim subber As String = ex.ToString().Substring(ex.ToString().IndexOf("Type") + 2, 7)
-            subber = subber.ToLower
-            Select Case subber
+            Dim errorKind As String = ex.ToString().Substring(ex.ToString().IndexOf("Type") + 2, 7)
+            errorKind = errorKind.ToLower
+            Select Case errorKind
                 Case "decrypt"
                     MsgBox("The password is incorrect.", MsgBoxStyle.Critical, "Error")
                 Case Else
@@ -61,9 +61,9 @@ Public Class Main
         Catch ex As Exception
             ' A CryptographicException on text that is not empty, as a wrong password gives, is
             ' reported as a wrong password or a different algorithm; anything else as no data.
-            Dim subber As String = If(TypeOf ex Is CryptographicException And tbox.Text <> String.Empty, "decrypt", ex.Message)
-            subber = subber.ToLower
-            Select Case subber
+            Dim errorKind As String = If(TypeOf ex Is CryptographicException And tbox.Text <> String.Empty, "decrypt", ex.Message)
+            errorKind = errorKind.ToLower
+            Select Case errorKind
                 Case "decrypt"
                     MsgBox("The password is incorrect or the data has been encrypted with a different algorithm with the current one.", MsgBoxStyle.Critical, "Error")
                 Case Else
